@@ -24,7 +24,7 @@ Public Module WebSync
             Using client As New WebClient()
                 client.Encoding = Encoding.UTF8
                 client.Headers.Add("Accept", "application/json")
-                client.Headers.Add("X-API-KEY", "YOUR_API_KEY")
+                client.Headers.Add("X-API-KEY", X_API_KEY)
 
                 Dim data As New Specialized.NameValueCollection
 
@@ -38,7 +38,7 @@ Public Module WebSync
 
                 data("store_id") = storeId
 
-                Dim url As String = "https://qr.menu-sync.example/sync.php"
+                Dim url As String = API_URL
                 Dim res As Byte() = client.UploadValues(url, "POST", data)
                 Dim responseStr As String = Encoding.UTF8.GetString(res)
 

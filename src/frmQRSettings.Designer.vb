@@ -23,9 +23,9 @@ Partial Class frmQRSettings
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmQRSettings))
-        Me.txtStoreID = New System.Windows.Forms.Label()
-        Me.txtApiUrl = New System.Windows.Forms.Label()
-        Me.txtApiKey = New System.Windows.Forms.Label()
+        Me.txtStoreID = New System.Windows.Forms.TextBox()
+        Me.txtApiUrl = New System.Windows.Forms.TextBox()
+        Me.txtApiKey = New System.Windows.Forms.TextBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
@@ -39,7 +39,7 @@ Partial Class frmQRSettings
         Me.txtStoreID.AutoSize = True
         Me.txtStoreID.Location = New System.Drawing.Point(409, 71)
         Me.txtStoreID.Name = "txtStoreID"
-        Me.txtStoreID.Size = New System.Drawing.Size(54, 13)
+        Me.txtStoreID.Size = New System.Drawing.Size(200, 20)
         Me.txtStoreID.TabIndex = 0
         Me.txtStoreID.Text = "txtStoreID"
         '
@@ -48,7 +48,7 @@ Partial Class frmQRSettings
         Me.txtApiUrl.AutoSize = True
         Me.txtApiUrl.Location = New System.Drawing.Point(409, 130)
         Me.txtApiUrl.Name = "txtApiUrl"
-        Me.txtApiUrl.Size = New System.Drawing.Size(46, 13)
+        Me.txtApiUrl.Size = New System.Drawing.Size(200, 20)
         Me.txtApiUrl.TabIndex = 1
         Me.txtApiUrl.Text = "txtApiUrl"
         '
@@ -57,7 +57,7 @@ Partial Class frmQRSettings
         Me.txtApiKey.AutoSize = True
         Me.txtApiKey.Location = New System.Drawing.Point(409, 204)
         Me.txtApiKey.Name = "txtApiKey"
-        Me.txtApiKey.Size = New System.Drawing.Size(51, 13)
+        Me.txtApiKey.Size = New System.Drawing.Size(200, 20)
         Me.txtApiKey.TabIndex = 2
         Me.txtApiKey.Text = "txtApiKey"
         '
@@ -128,9 +128,9 @@ Partial Class frmQRSettings
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents txtStoreID As Label
-    Friend WithEvents txtApiUrl As Label
-    Friend WithEvents txtApiKey As Label
+    Friend WithEvents txtStoreID As TextBox
+    Friend WithEvents txtApiUrl As TextBox
+    Friend WithEvents txtApiKey As TextBox
     Friend WithEvents TextBox1 As TextBox
     Friend WithEvents TextBox2 As TextBox
     Friend WithEvents TextBox3 As TextBox

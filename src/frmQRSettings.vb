@@ -5,7 +5,7 @@ Public Class frmQRSettings
 
     Private Sub frmQRSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' Shows the session values. The save handler writes back whatever these three labels hold.
+        ' Shows the session values. The save handler writes back whatever these three boxes hold.
         txtStoreID.Text = StoreID
         txtApiUrl.Text = API_URL
         txtApiKey.Text = X_API_KEY
