@@ -3,7 +3,7 @@ Partial Public Class RPOS_DBDataSet1
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableActivation = CType(MyBase.Tables("Activation"),ActivationDataTable)
         If (initTable = true) Then
             If (Not (Me.tableActivation) Is Nothing) Then

@@ -1,0 +1,30 @@
+Imports System.Data.SqlClient
+Imports RestaurantPOS10.RPOS_DBDataSet1TableAdapters
+
+''' <summary>J9: RPOS_DBDataSet1's WorkPeriodStartTableAdapter on RPOS_DB through the SQL Server stand-in.</summary>
+Public Class RPOS_DBDataSet1Tests
+
+    <Fact>
+    Public Sub WorkPeriodStartAdapter_InsertsFillsTypedUpdatesAndDeletes()
+        Dim ta As New WorkPeriodStartTableAdapter()
+        ta.Connection = New SqlConnection(TestEnv.UseDatabase())
+        Dim opened As Date = New Date(2001, 1, 1).AddSeconds(New Random().Next(1, 100000000))
+        Assert.Equal(1, ta.Insert(opened, "Open"))
+        Assert.Equal(1, ta.Insert(opened.AddHours(1), "Open"))
+
+        Dim table As New RPOS_DBDataSet1.WorkPeriodStartDataTable()
+        ta.Fill(table)
+        Dim first As RPOS_DBDataSet1.WorkPeriodStartRow = table.Single(Function(r) r.WPStart = opened)
+        Dim second As RPOS_DBDataSet1.WorkPeriodStartRow = table.Single(Function(r) r.WPStart = opened.AddHours(1))
+        Dim firstId As Integer = first.ID, secondId As Integer = second.ID
+        Assert.NotEqual(firstId, secondId)
+        Assert.Equal("Open", second.Status.Trim())
+        first.Status = "Close"
+        second.Delete()
+        Assert.Equal(2, ta.Update(table))
+
+        Dim back As RPOS_DBDataSet1.WorkPeriodStartDataTable = ta.GetData()
+        Assert.Equal("Close", back.Single(Function(r) r.ID = firstId).Status.Trim())
+        Assert.DoesNotContain(back, Function(r) r.ID = secondId)
+    End Sub
+End Class
