@@ -958,6 +958,146 @@ Partial Public Class RPOS_DBDataSet1
         MyBase.Tables.Add(Me.tableWorkPeriodEnd)
         Me.tableWorkPeriodStart = New WorkPeriodStartDataTable()
         MyBase.Tables.Add(Me.tableWorkPeriodStart)
+        Me.relationFK_BankAccountLedger_BankAccountRegistration = New Global.System.Data.DataRelation("FK_BankAccountLedger_BankAccountRegistration", New Global.System.Data.DataColumn() {Me.tableBankAccountRegistration.AccountNoColumn}, New Global.System.Data.DataColumn() {Me.tableBankAccountLedger.AccNoColumn}, false)
+        Me.Relations.Add(Me.relationFK_BankAccountLedger_BankAccountRegistration)
+        Me.relationFK_BankAccountRegistration_BankBranch = New Global.System.Data.DataRelation("FK_BankAccountRegistration_BankBranch", New Global.System.Data.DataColumn() {Me.tableBankBranch.IdColumn}, New Global.System.Data.DataColumn() {Me.tableBankAccountRegistration.BranchIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_BankAccountRegistration_BankBranch)
+        Me.relationFK_BankBranch_Bank = New Global.System.Data.DataRelation("FK_BankBranch_Bank", New Global.System.Data.DataColumn() {Me.tableBank.BankNameColumn}, New Global.System.Data.DataColumn() {Me.tableBankBranch.BankNameColumn}, false)
+        Me.Relations.Add(Me.relationFK_BankBranch_Bank)
+        Me.relationFK_Category_Kitchen = New Global.System.Data.DataRelation("FK_Category_Kitchen", New Global.System.Data.DataColumn() {Me.tableKitchen.KitchennameColumn}, New Global.System.Data.DataColumn() {Me.tableCategory.KitchenColumn}, false)
+        Me.Relations.Add(Me.relationFK_Category_Kitchen)
+        Me.relationFK_ClockIN_Registration = New Global.System.Data.DataRelation("FK_ClockIN_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableClockIN.UserIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ClockIN_Registration)
+        Me.relationFK_ClockOUT_ClockIN = New Global.System.Data.DataRelation("FK_ClockOUT_ClockIN", New Global.System.Data.DataColumn() {Me.tableClockIN.IDColumn}, New Global.System.Data.DataColumn() {Me.tableClockOUT.ClockInIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ClockOUT_ClockIN)
+        Me.relationFK_CreditCustomerLedger_CreditCustomer = New Global.System.Data.DataRelation("FK_CreditCustomerLedger_CreditCustomer", New Global.System.Data.DataColumn() {Me.tableCreditCustomer.CC_IDColumn}, New Global.System.Data.DataColumn() {Me.tableCreditCustomerLedger.CreditCustomer_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_CreditCustomerLedger_CreditCustomer)
+        Me.relationFK_CreditCustomerPayment_CreditCustomer = New Global.System.Data.DataRelation("FK_CreditCustomerPayment_CreditCustomer", New Global.System.Data.DataColumn() {Me.tableCreditCustomer.CC_IDColumn}, New Global.System.Data.DataColumn() {Me.tableCreditCustomerPayment.CreditCustomer_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_CreditCustomerPayment_CreditCustomer)
+        Me.relationFK_Dish_Category = New Global.System.Data.DataRelation("FK_Dish_Category", New Global.System.Data.DataColumn() {Me.tableCategory.CategoryNameColumn}, New Global.System.Data.DataColumn() {Me.tableDish.CategoryColumn}, false)
+        Me.Relations.Add(Me.relationFK_Dish_Category)
+        Me.relationFK_Expense_ExpenseType = New Global.System.Data.DataRelation("FK_Expense_ExpenseType", New Global.System.Data.DataColumn() {Me.tableExpenseType.TypeColumn}, New Global.System.Data.DataColumn() {Me.tableExpense.ExpenseTypeColumn}, false)
+        Me.Relations.Add(Me.relationFK_Expense_ExpenseType)
+        Me.relationFK_FundDeposit_BankAccountRegistration = New Global.System.Data.DataRelation("FK_FundDeposit_BankAccountRegistration", New Global.System.Data.DataColumn() {Me.tableBankAccountRegistration.AccountNoColumn}, New Global.System.Data.DataColumn() {Me.tableFundDeposit.AccNoColumn}, false)
+        Me.Relations.Add(Me.relationFK_FundDeposit_BankAccountRegistration)
+        Me.relationFK_Logs_Registration = New Global.System.Data.DataRelation("FK_Logs_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableLogs.UserIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Logs_Registration)
+        Me.relationFK_LoyaltyMemberLedgerBook_LoyaltyMember = New Global.System.Data.DataRelation("FK_LoyaltyMemberLedgerBook_LoyaltyMember", New Global.System.Data.DataColumn() {Me.tableLoyaltyMember.MemberIDColumn}, New Global.System.Data.DataColumn() {Me.tableLoyaltyMemberLedgerBook.MemberIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_LoyaltyMemberLedgerBook_LoyaltyMember)
+        Me.relationFK_MemberLedger_Member = New Global.System.Data.DataRelation("FK_MemberLedger_Member", New Global.System.Data.DataColumn() {Me.tableMember.MemberIDColumn}, New Global.System.Data.DataColumn() {Me.tableMemberLedger.MemberIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_MemberLedger_Member)
+        Me.relationFK_Modifiers_Dish = New Global.System.Data.DataRelation("FK_Modifiers_Dish", New Global.System.Data.DataColumn() {Me.tableDish.DishNameColumn}, New Global.System.Data.DataColumn() {Me.tableModifiers.ItemColumn}, false)
+        Me.Relations.Add(Me.relationFK_Modifiers_Dish)
+        Me.relationFK_Payment_Supplier = New Global.System.Data.DataRelation("FK_Payment_Supplier", New Global.System.Data.DataColumn() {Me.tableSupplier.IDColumn}, New Global.System.Data.DataColumn() {Me.tablePayment.SupplierIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Payment_Supplier)
+        Me.relationFK_Payment_Withdraw_BankAccountRegistration = New Global.System.Data.DataRelation("FK_Payment_Withdraw_BankAccountRegistration", New Global.System.Data.DataColumn() {Me.tableBankAccountRegistration.AccountNoColumn}, New Global.System.Data.DataColumn() {Me.tablePayment_Withdraw.AccountFromColumn}, false)
+        Me.Relations.Add(Me.relationFK_Payment_Withdraw_BankAccountRegistration)
+        Me.relationFK_PizzaMaster_PizzaSize = New Global.System.Data.DataRelation("FK_PizzaMaster_PizzaSize", New Global.System.Data.DataColumn() {Me.tablePizzaSize.SizeColumn}, New Global.System.Data.DataColumn() {Me.tablePizzaMaster.PizzaSizeColumn}, false)
+        Me.Relations.Add(Me.relationFK_PizzaMaster_PizzaSize)
+        Me.relationFK_PizzaModifier_PizzaMaster = New Global.System.Data.DataRelation("FK_PizzaModifier_PizzaMaster", New Global.System.Data.DataColumn() {Me.tablePizzaMaster.Pizza_IDColumn}, New Global.System.Data.DataColumn() {Me.tablePizzaModifier.PizzaIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_PizzaModifier_PizzaMaster)
+        Me.relationFK_PizzaTopping_PizzaSize = New Global.System.Data.DataRelation("FK_PizzaTopping_PizzaSize", New Global.System.Data.DataColumn() {Me.tablePizzaSize.SizeColumn}, New Global.System.Data.DataColumn() {Me.tablePizzaTopping.PizzaSizeColumn}, false)
+        Me.Relations.Add(Me.relationFK_PizzaTopping_PizzaSize)
+        Me.relationFK_Product_Product = New Global.System.Data.DataRelation("FK_Product_Product", New Global.System.Data.DataColumn() {Me.tableUnitMaster.UnitColumn}, New Global.System.Data.DataColumn() {Me.tableProduct.UnitColumn}, false)
+        Me.Relations.Add(Me.relationFK_Product_Product)
+        Me.relationFK_Product_RMCategory = New Global.System.Data.DataRelation("FK_Product_RMCategory", New Global.System.Data.DataColumn() {Me.tableRMCategory.CategoryNameColumn}, New Global.System.Data.DataColumn() {Me.tableProduct.CategoryColumn}, false)
+        Me.Relations.Add(Me.relationFK_Product_RMCategory)
+        Me.relationFK_Product_OpeningStock_Product1 = New Global.System.Data.DataRelation("FK_Product_OpeningStock_Product1", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableProduct_OpeningStock.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Product_OpeningStock_Product1)
+        Me.relationFK_Product_OpeningStock_Warehouse = New Global.System.Data.DataRelation("FK_Product_OpeningStock_Warehouse", New Global.System.Data.DataColumn() {Me.tableWarehouse.WarehouseNameColumn}, New Global.System.Data.DataColumn() {Me.tableProduct_OpeningStock.WarehouseColumn}, false)
+        Me.Relations.Add(Me.relationFK_Product_OpeningStock_Warehouse)
+        Me.relationFK_Purchase_Supplier = New Global.System.Data.DataRelation("FK_Purchase_Supplier", New Global.System.Data.DataColumn() {Me.tableSupplier.IDColumn}, New Global.System.Data.DataColumn() {Me.tablePurchase.Supplier_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Purchase_Supplier)
+        Me.relationFK_Purchase_Join_Product = New Global.System.Data.DataRelation("FK_Purchase_Join_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tablePurchase_Join.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Purchase_Join_Product)
+        Me.relationFK_Purchase_Join_Purchase = New Global.System.Data.DataRelation("FK_Purchase_Join_Purchase", New Global.System.Data.DataColumn() {Me.tablePurchase.ST_IDColumn}, New Global.System.Data.DataColumn() {Me.tablePurchase_Join.PurchaseIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Purchase_Join_Purchase)
+        Me.relationFK_Purchase_Join_Warehouse = New Global.System.Data.DataRelation("FK_Purchase_Join_Warehouse", New Global.System.Data.DataColumn() {Me.tableWarehouse.WarehouseNameColumn}, New Global.System.Data.DataColumn() {Me.tablePurchase_Join.WarehouseColumn}, false)
+        Me.Relations.Add(Me.relationFK_Purchase_Join_Warehouse)
+        Me.relationFK_PurchaseOrder_Supplier = New Global.System.Data.DataRelation("FK_PurchaseOrder_Supplier", New Global.System.Data.DataColumn() {Me.tableSupplier.IDColumn}, New Global.System.Data.DataColumn() {Me.tablePurchaseOrder.Supplier_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_PurchaseOrder_Supplier)
+        Me.relationFK_PurchaseOrder_Join_Product = New Global.System.Data.DataRelation("FK_PurchaseOrder_Join_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tablePurchaseOrder_Join.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_PurchaseOrder_Join_Product)
+        Me.relationFK_PurchaseOrder_Join_PurchaseOrder = New Global.System.Data.DataRelation("FK_PurchaseOrder_Join_PurchaseOrder", New Global.System.Data.DataColumn() {Me.tablePurchaseOrder.PO_IDColumn}, New Global.System.Data.DataColumn() {Me.tablePurchaseOrder_Join.PurchaseOrderIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_PurchaseOrder_Join_PurchaseOrder)
+        Me.relationFK_Recipe_Dish = New Global.System.Data.DataRelation("FK_Recipe_Dish", New Global.System.Data.DataColumn() {Me.tableDish.DishNameColumn}, New Global.System.Data.DataColumn() {Me.tableRecipe.DishColumn}, false)
+        Me.Relations.Add(Me.relationFK_Recipe_Dish)
+        Me.relationFK_Recipe_Join_Product = New Global.System.Data.DataRelation("FK_Recipe_Join_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableRecipe_Join.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Recipe_Join_Product)
+        Me.relationFK_Recipe_Join_Recipe = New Global.System.Data.DataRelation("FK_Recipe_Join_Recipe", New Global.System.Data.DataColumn() {Me.tableRecipe.R_IDColumn}, New Global.System.Data.DataColumn() {Me.tableRecipe_Join.RecipeIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Recipe_Join_Recipe)
+        Me.relationFK_RestaurantPOS_BillingInfoEB_Registration = New Global.System.Data.DataRelation("FK_RestaurantPOS_BillingInfoEB_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoEB.OperatorColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_BillingInfoEB_Registration)
+        Me.relationFK_RestaurantPOS_BillingInfoHD_EmployeeRegistration = New Global.System.Data.DataRelation("FK_RestaurantPOS_BillingInfoHD_EmployeeRegistration", New Global.System.Data.DataColumn() {Me.tableEmployeeRegistration.EmpIdColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoHD.Employee_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_BillingInfoHD_EmployeeRegistration)
+        Me.relationFK_RestaurantPOS_BillingInfoHD_Registration = New Global.System.Data.DataRelation("FK_RestaurantPOS_BillingInfoHD_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoHD.OperatorColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_BillingInfoHD_Registration)
+        Me.relationFK_RestaurantPOS_BillingInfoKOT_Registration = New Global.System.Data.DataRelation("FK_RestaurantPOS_BillingInfoKOT_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoKOT.OperatorColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_BillingInfoKOT_Registration)
+        Me.relationFK_RestaurantPOS_BillingInfoTA_Registration = New Global.System.Data.DataRelation("FK_RestaurantPOS_BillingInfoTA_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoTA.OperatorColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_BillingInfoTA_Registration)
+        Me.relationFK_RestaurantPOS_OrderedProductBillEB_RestaurantPOS_BillingInfoEB = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderedProductBillEB_RestaurantPOS_BillingInfoEB", New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoEB.IdColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderedProductBillEB.BillIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderedProductBillEB_RestaurantPOS_BillingInfoEB)
+        Me.relationFK_RestaurantPOS_OrderedProductBillHD_RestaurantPOS_BillingInfoHD = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderedProductBillHD_RestaurantPOS_BillingInfoHD", New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoHD.IdColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderedProductBillHD.BillIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderedProductBillHD_RestaurantPOS_BillingInfoHD)
+        Me.relationFK_RestaurantPOS_OrderedProductBillKOT_R_Table = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderedProductBillKOT_R_Table", New Global.System.Data.DataColumn() {Me.tableR_Table.TableNoColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderedProductBillKOT.TableNoColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderedProductBillKOT_R_Table)
+        Me.relationFK_RestaurantPOS_OrderedProductBillKOT_TempRestaurantPOS_OrderInfoKOT = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderedProductBillKOT_TempRestaurantPOS_OrderInfoKOT", New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoKOT.IdColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderedProductBillKOT.BillIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderedProductBillKOT_TempRestaurantPOS_OrderInfoKOT)
+        Me.relationFK_RestaurantPOS_OrderedProductBillTA_RestaurantPOS_BillingInfoTA = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderedProductBillTA_RestaurantPOS_BillingInfoTA", New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_BillingInfoTA.IdColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderedProductBillTA.BillIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderedProductBillTA_RestaurantPOS_BillingInfoTA)
+        Me.relationFK_RestaurantPOS_OrderedProductKOT_RestaurantPOS_OrderInfoKOT = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderedProductKOT_RestaurantPOS_OrderInfoKOT", New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderInfoKOT.IDColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderedProductKOT.TicketIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderedProductKOT_RestaurantPOS_OrderInfoKOT)
+        Me.relationFK_RestaurantPOS_OrderInfoKOT_R_Table = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderInfoKOT_R_Table", New Global.System.Data.DataColumn() {Me.tableR_Table.TableNoColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderInfoKOT.TableNoColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderInfoKOT_R_Table)
+        Me.relationFK_RestaurantPOS_OrderInfoKOT_Registration = New Global.System.Data.DataRelation("FK_RestaurantPOS_OrderInfoKOT_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableRestaurantPOS_OrderInfoKOT.OperatorColumn}, false)
+        Me.Relations.Add(Me.relationFK_RestaurantPOS_OrderInfoKOT_Registration)
+        Me.relationFK_RM_Used_Join_Product = New Global.System.Data.DataRelation("FK_RM_Used_Join_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableRM_Used_Join.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RM_Used_Join_Product)
+        Me.relationFK_RM_Used_Join_RM_Used = New Global.System.Data.DataRelation("FK_RM_Used_Join_RM_Used", New Global.System.Data.DataColumn() {Me.tableRM_Used.RM_IDColumn}, New Global.System.Data.DataColumn() {Me.tableRM_Used_Join.RawMaterialIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RM_Used_Join_RM_Used)
+        Me.relationFK_Stock_Store_Join_Dish = New Global.System.Data.DataRelation("FK_Stock_Store_Join_Dish", New Global.System.Data.DataColumn() {Me.tableDish.DishNameColumn}, New Global.System.Data.DataColumn() {Me.tableStock_Store_Join.DishColumn}, false)
+        Me.Relations.Add(Me.relationFK_Stock_Store_Join_Dish)
+        Me.relationFK_Stock_Store_Join_Stock_Store = New Global.System.Data.DataRelation("FK_Stock_Store_Join_Stock_Store", New Global.System.Data.DataColumn() {Me.tableStock_Store.St_IDColumn}, New Global.System.Data.DataColumn() {Me.tableStock_Store_Join.StockIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Stock_Store_Join_Stock_Store)
+        Me.relationFK_StockAdjustment_Kitchen_Product = New Global.System.Data.DataRelation("FK_StockAdjustment_Kitchen_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableStockAdjustment_Store.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StockAdjustment_Kitchen_Product)
+        Me.relationFK_StockAdjustment_Warehouse_Product = New Global.System.Data.DataRelation("FK_StockAdjustment_Warehouse_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableStockAdjustment_Warehouse.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StockAdjustment_Warehouse_Product)
+        Me.relationFK_StockAdjustment_Warehouse_Warehouse = New Global.System.Data.DataRelation("FK_StockAdjustment_Warehouse_Warehouse", New Global.System.Data.DataColumn() {Me.tableWarehouse.WarehouseNameColumn}, New Global.System.Data.DataColumn() {Me.tableStockAdjustment_Warehouse.WarehouseColumn}, false)
+        Me.Relations.Add(Me.relationFK_StockAdjustment_Warehouse_Warehouse)
+        Me.relationFK_StockTransfer_Kitchen = New Global.System.Data.DataRelation("FK_StockTransfer_Kitchen", New Global.System.Data.DataColumn() {Me.tableKitchen.KitchennameColumn}, New Global.System.Data.DataColumn() {Me.tableStockTransfer.KitchenColumn}, false)
+        Me.Relations.Add(Me.relationFK_StockTransfer_Kitchen)
+        Me.relationFK_StockTransfer_Join_StockTransfer = New Global.System.Data.DataRelation("FK_StockTransfer_Join_StockTransfer", New Global.System.Data.DataColumn() {Me.tableStockTransfer.ST_IDColumn}, New Global.System.Data.DataColumn() {Me.tableStockTransfer_Join.StockTransferIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StockTransfer_Join_StockTransfer)
+        Me.relationFK_StockTransfer_Product = New Global.System.Data.DataRelation("FK_StockTransfer_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableStockTransfer_Join.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StockTransfer_Product)
+        Me.relationFK_StockTransfer_Warehouse = New Global.System.Data.DataRelation("FK_StockTransfer_Warehouse", New Global.System.Data.DataColumn() {Me.tableWarehouse.WarehouseNameColumn}, New Global.System.Data.DataColumn() {Me.tableStockTransfer_Join.WarehouseColumn}, false)
+        Me.Relations.Add(Me.relationFK_StockTransfer_Warehouse)
+        Me.relationFK_TableLayout_R_Table = New Global.System.Data.DataRelation("FK_TableLayout_R_Table", New Global.System.Data.DataColumn() {Me.tableR_Table.TableNoColumn}, New Global.System.Data.DataColumn() {Me.tableTableLayout.TableNoColumn}, false)
+        Me.Relations.Add(Me.relationFK_TableLayout_R_Table)
+        Me.relationFK_TableMapping_R_Table = New Global.System.Data.DataRelation("FK_TableMapping_R_Table", New Global.System.Data.DataColumn() {Me.tableR_Table.TableNoColumn}, New Global.System.Data.DataColumn() {Me.tableTableMapping.TableNoColumn}, false)
+        Me.Relations.Add(Me.relationFK_TableMapping_R_Table)
+        Me.relationFK_TableMapping_Registration = New Global.System.Data.DataRelation("FK_TableMapping_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableTableMapping.UserIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_TableMapping_Registration)
+        Me.relationFK_Temp_Stock_Product = New Global.System.Data.DataRelation("FK_Temp_Stock_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableTemp_Stock.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Temp_Stock_Product)
+        Me.relationFK_Temp_Stock_Warehouse = New Global.System.Data.DataRelation("FK_Temp_Stock_Warehouse", New Global.System.Data.DataColumn() {Me.tableWarehouse.WarehouseNameColumn}, New Global.System.Data.DataColumn() {Me.tableTemp_Stock.WarehouseColumn}, false)
+        Me.Relations.Add(Me.relationFK_Temp_Stock_Warehouse)
+        Me.relationFK_Temp_Stock_RM_Product = New Global.System.Data.DataRelation("FK_Temp_Stock_RM_Product", New Global.System.Data.DataColumn() {Me.tableProduct.PIDColumn}, New Global.System.Data.DataColumn() {Me.tableTemp_Stock_RM.ProductIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Temp_Stock_RM_Product)
+        Me.relationFK_TempStock_Store_Dish = New Global.System.Data.DataRelation("FK_TempStock_Store_Dish", New Global.System.Data.DataColumn() {Me.tableDish.DishNameColumn}, New Global.System.Data.DataColumn() {Me.tableTemp_Stock_Store.DishColumn}, false)
+        Me.Relations.Add(Me.relationFK_TempStock_Store_Dish)
+        Me.relationFK_UserRights_Registration = New Global.System.Data.DataRelation("FK_UserRights_Registration", New Global.System.Data.DataColumn() {Me.tableRegistration.UserIDColumn}, New Global.System.Data.DataColumn() {Me.tableUserRights.UserIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_UserRights_Registration)
+        Me.relationFK_Voucher_OtherDetails_Expense = New Global.System.Data.DataRelation("FK_Voucher_OtherDetails_Expense", New Global.System.Data.DataColumn() {Me.tableExpense.ExpenseNameColumn}, New Global.System.Data.DataColumn() {Me.tableVoucher_OtherDetails.ParticularsColumn}, false)
+        Me.Relations.Add(Me.relationFK_Voucher_OtherDetails_Expense)
+        Me.relationFK_Voucher_OtherDetails_Voucher = New Global.System.Data.DataRelation("FK_Voucher_OtherDetails_Voucher", New Global.System.Data.DataColumn() {Me.tableVoucher.IDColumn}, New Global.System.Data.DataColumn() {Me.tableVoucher_OtherDetails.VoucherIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Voucher_OtherDetails_Voucher)
+        Me.relationFK_Warehouse_WarehouseType = New Global.System.Data.DataRelation("FK_Warehouse_WarehouseType", New Global.System.Data.DataColumn() {Me.tableWarehouseType.TypeColumn}, New Global.System.Data.DataColumn() {Me.tableWarehouse.WarehouseTypeColumn}, false)
+        Me.Relations.Add(Me.relationFK_Warehouse_WarehouseType)
+        Me.relationFK_WorkPeriodEnd_WorkPeriodStart = New Global.System.Data.DataRelation("FK_WorkPeriodEnd_WorkPeriodStart", New Global.System.Data.DataColumn() {Me.tableWorkPeriodStart.IDColumn}, New Global.System.Data.DataColumn() {Me.tableWorkPeriodEnd.IdColumn}, false)
+        Me.Relations.Add(Me.relationFK_WorkPeriodEnd_WorkPeriodStart)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1336,11 +1476,16 @@ Partial Public Class RPOS_DBDataSet1
     Public Class EmployeeRegistrationDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmployeeRegistrationRow)
         
+        Private columnEmpId As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
             MyBase.New
             Me.TableName = "EmployeeRegistration"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1363,7 +1508,23 @@ Partial Public Class RPOS_DBDataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EmpIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmpId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnEmpId = MyBase.Columns("EmpId")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnEmpId = New Global.System.Data.DataColumn("EmpId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmpId)
         End Sub
     End Class
     
@@ -1406,6 +1567,22 @@ Partial Public Class RPOS_DBDataSet1
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExpenseNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpenseName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExpenseTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpenseType
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports RestaurantPOS10.RPOS_DBDataSet1TableAdapters
 
-''' <summary>J9: RPOS_DBDataSet1's WorkPeriodStartTableAdapter on RPOS_DB through the SQL Server stand-in.</summary>
+''' <summary>J9: RPOS_DBDataSet1's WorkPeriodStartTableAdapter on RPOS_DB through the SQL Server stand-in, and its relations.</summary>
 Public Class RPOS_DBDataSet1Tests
 
     <Fact>
@@ -26,5 +26,15 @@ Public Class RPOS_DBDataSet1Tests
         Dim back As RPOS_DBDataSet1.WorkPeriodStartDataTable = ta.GetData()
         Assert.Equal("Close", back.Single(Function(r) r.ID = firstId).Status.Trim())
         Assert.DoesNotContain(back, Function(r) r.ID = secondId)
+    End Sub
+
+    <Fact>
+    Public Sub KitchenWithTwoCategories_NavigatesBothWays()
+        Dim ds As New RPOS_DBDataSet1()
+        Dim kitchen As RPOS_DBDataSet1.KitchenRow = ds.Kitchen.AddKitchenRow("Əsas", "Printer1", "True")
+        Dim soup As RPOS_DBDataSet1.CategoryRow = ds.Category.AddCategoryRow("Şorbalar", 18D, 0D, 0D, 0, kitchen)
+        ds.Category.AddCategoryRow("Salatlar", 18D, 0D, 0D, 0, kitchen)
+        Assert.Equal(2, kitchen.GetCategoryRows().Length)
+        Assert.Equal("Əsas", soup.KitchenRow.Kitchenname)
     End Sub
 End Class
