@@ -34,7 +34,7 @@ Public Module WebSync
                 ' A decimal comma is sent as a dot, so "12,50" goes out as "12.50".
                 data("price") = price.Replace(",", ".")
                 data("category") = category
-                data("description") = HttpUtility.UrlEncode(base64)
+                data("description") = base64
 
                 data("store_id") = storeId
 

@@ -17,7 +17,7 @@ Public Class WebSyncTests
     Public Sub TwoDishesReachTheQrMenuWithTheirFields()
         Dim log As String = UseQrMenu()
         IO.Directory.CreateDirectory(Application.StartupPath & "/images")
-        ' These bytes are "+/+/AQ==" in base64; WebSync UrlEncodes that into the form.
+        ' These bytes are "+/+/AQ==" in base64, whose characters the form encoding must carry through.
         IO.File.WriteAllBytes(Application.StartupPath & "/images/x.png", New Byte() {&HFB, &HFF, &HBF, &H1})
         Dim before As Integer = Records(log).Length
 
@@ -29,7 +29,7 @@ Public Class WebSyncTests
 
         Assert.Empty(messages)
         Assert.Equal(New String() {
-            "{""hotel_name"":""Hotel A"",""dish"":""Plov"",""price"":""12.50"",""category"":""Main"",""description"":""%2b%2f%2b%2fAQ%3d%3d"",""store_id"":""7""}",
+            "{""hotel_name"":""Hotel A"",""dish"":""Plov"",""price"":""12.50"",""category"":""Main"",""description"":""+/+/AQ=="",""store_id"":""7""}",
             "{""hotel_name"":""Hotel A"",""dish"":""Tea"",""price"":""3"",""category"":""Drinks"",""description"":"""",""store_id"":""7""}"},
             Records(log).Skip(before).ToArray())
     End Sub
