@@ -14,24 +14,26 @@ Public Class frmQRSettings
 
     Private Sub btnSaveConfig_Click(sender As Object, e As EventArgs) Handles btnSaveConfig.Click
         Try
-            ' The three updates share one connection with no transaction, so a failure partway
-            ' leaves the earlier keys already saved.
+            ' The three updates share one connection and one transaction, so a failure partway
+            ' saves none of the keys.
             Using connection As New SqlConnection(ConnectionString.cs)
                 connection.Open()
+                Dim transaction As SqlTransaction = connection.BeginTransaction()
                 ' A missing ConfigKey row updates nothing and raises no error; no row is inserted.
-                Using command As New SqlCommand("UPDATE R_SystemConfig SET ConfigValue = @v WHERE ConfigKey = 'StoreID'", connection)
+                Using command As New SqlCommand("UPDATE R_SystemConfig SET ConfigValue = @v WHERE ConfigKey = 'StoreID'", connection, transaction)
                     command.Parameters.AddWithValue("@v", txtStoreID.Text)
                     command.ExecuteNonQuery()
                 End Using
 
-                Using command As New SqlCommand("UPDATE R_SystemConfig SET ConfigValue = @v WHERE ConfigKey = 'API_URL'", connection)
+                Using command As New SqlCommand("UPDATE R_SystemConfig SET ConfigValue = @v WHERE ConfigKey = 'API_URL'", connection, transaction)
                     command.Parameters.AddWithValue("@v", txtApiUrl.Text)
                     command.ExecuteNonQuery()
                 End Using
-                Using command As New SqlCommand("UPDATE R_SystemConfig SET ConfigValue = @v WHERE ConfigKey = 'X_API_KEY'", connection)
+                Using command As New SqlCommand("UPDATE R_SystemConfig SET ConfigValue = @v WHERE ConfigKey = 'X_API_KEY'", connection, transaction)
                     command.Parameters.AddWithValue("@v", txtApiKey.Text)
                     command.ExecuteNonQuery()
                 End Using
+                transaction.Commit()
                 ' --- MODUL YADDAŞININ YENİLƏNMƏSİ ---
                 ' İstifadəçi form açıq ikən ayarları dəyişsə, modul dərhal bunu bilir
                 StoreID = txtStoreID.Text
