@@ -5,7 +5,7 @@
 Friend Class TdsSession
     Private Shared lastTransaction As Long
     Private Shared ReadOnly CountedVerbs As String() = {"SELECT", "INSERT", "DELETE", "UPDATE"}
-    Private Shared ReadOnly VerbTokens As Integer() = {&HC1, &HC3, &HC4, &HC5}
+    Private Shared ReadOnly VerbCommands As Integer() = {&HC1, &HC3, &HC4, &HC5}
     Private ReadOnly client As TcpClient
     Private ReadOnly stream As NetworkStream
     Private ReadOnly db As SqliteConnection
@@ -170,11 +170,11 @@ Friend Class TdsSession
                 Next
             End If
             ' The count goes with SELECT (0xC1), INSERT, DELETE and UPDATE; the adapters read the latter three.
-            Dim command As Integer = Array.IndexOf(CountedVerbs, result.Verb)
-            If command < 0 Then
+            Dim verbIndex As Integer = Array.IndexOf(CountedVerbs, result.Verb)
+            If verbIndex < 0 Then
                 output.Done(doneToken, more, 0, 0)
             Else
-                output.Done(doneToken, more Or &H10, VerbTokens(command), result.Count)
+                output.Done(doneToken, more Or &H10, VerbCommands(verbIndex), result.Count)
             End If
         Next
         If rpc Then
