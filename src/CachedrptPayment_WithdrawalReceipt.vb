@@ -43,7 +43,7 @@ Public Class CachedrptPayment_WithdrawalReceipt
 
         '  NOTE: This function is used to provide the key that will be used to find the report in the cache.
         '  The default implementation (when this function returns Nothing), is to generate a key based on the name of the report.
-        '  If   this report has551 parameters , or it's report data depends on873 database login information, or
+        '  If   this report has parameters , or it's report data depends on database login information, or
         '  if you want to Not use the report caching functionality For Me report For Me user, generate a unique
         '  key And return it here. To take the default action, Return Nothing (Null In VB.Net).
 
@@ -92,11 +92,11 @@ Public Class CachedrptPayment_WithdrawalReceipt
     ''' </summary>
     Public Overridable Property ShareDBLogonInfo() As Boolean Implements ICachedReport.ShareDBLogonInfo
         Get
-            '  NOTE: The value 'false' is used If the report should be accessed Using the549 login794 credentials774
-            '  defined590 at846 design920 time. To access the report Using the437 value775 in the558 TableLogOnInfo260 property,
+            '  NOTE: The value 'false' is used If the report should be accessed Using the login credentials
+            '  defined at design time. To access the report Using the value in the TableLogOnInfo property,
             '  return true.
 
-            '  NOTE: Change the value to true If your code921 sets236 the table logon519 credentials.
+            '  NOTE: Change the value to true If your code sets the table logon credentials.
 
             Return False
 
