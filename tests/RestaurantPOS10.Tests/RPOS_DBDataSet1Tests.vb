@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports RestaurantPOS10.RPOS_DBDataSet1TableAdapters
 
-''' <summary>J9: RPOS_DBDataSet1's WorkPeriodStartTableAdapter on RPOS_DB through the SQL Server stand-in, and its relations.</summary>
+''' <summary>RPOS_DBDataSet1's WorkPeriodStartTableAdapter on RPOS_DB through the SQL Server stand-in, and its relations.</summary>
 Public Class RPOS_DBDataSet1Tests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports RestaurantPOS10.RPOS_DBDataSetTableAdapters
 
-''' <summary>J8: RPOS_DBDataSet's ExpenseTableAdapter on RPOS_DB through the SQL Server stand-in.</summary>
+''' <summary>RPOS_DBDataSet's ExpenseTableAdapter on RPOS_DB through the SQL Server stand-in.</summary>
 Public Class RPOS_DBDataSetTests
 
     Private Shared Function NewAdapter() As ExpenseTableAdapter
