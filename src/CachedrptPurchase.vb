@@ -31,10 +31,10 @@ Public Class CachedrptPurchase
     End Property
 
     Public Overridable Function CreateReport() As Global.CrystalDecisions.CrystalReports.Engine.ReportDocument Implements Global.CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim TRReport As New rptPurchase
+        Dim rpt As New rptPurchase
         ' Gives the new report this component's Site so it joins the same container.
-        TRReport.Site = Me.Site
-        Return TRReport
+        rpt.Site = Me.Site
+        Return rpt
     End Function
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.[Shared].RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey

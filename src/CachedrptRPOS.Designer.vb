@@ -35,9 +35,9 @@ Public Class CachedrptRPOS
     End Property
 	
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim rptH As rptRPOS = New rptRPOS
-        rptH.Site = Me.Site
-        Return rptH
+        Dim rpt As rptRPOS = New rptRPOS
+        rpt.Site = Me.Site
+        Return rpt
     End Function
 	
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey

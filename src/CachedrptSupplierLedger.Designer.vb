@@ -35,9 +35,9 @@ Public Class CachedrptSupplierLedger
     End Property
 	
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim rptH As rptSupplierLedger = New rptSupplierLedger
-        rptH.Site = Me.Site
-        Return rptH
+        Dim rpt As rptSupplierLedger = New rptSupplierLedger
+        rpt.Site = Me.Site
+        Return rpt
     End Function
 	
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey

@@ -35,9 +35,9 @@ Public Class CachedrptVoucher
     End Property
 	
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim rptH As rptVoucher = New rptVoucher
-        rptH.Site = Me.Site
-        Return rptH
+        Dim rpt As rptVoucher = New rptVoucher
+        rpt.Site = Me.Site
+        Return rpt
     End Function
 	
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
