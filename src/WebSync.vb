@@ -38,8 +38,7 @@ Public Module WebSync
 
                 data("store_id") = storeId
 
-                Dim url As String = API_URL
-                Dim res As Byte() = client.UploadValues(url, "POST", data)
+                Dim res As Byte() = client.UploadValues(API_URL, "POST", data)
                 Dim responseStr As String = Encoding.UTF8.GetString(res)
 
                 ' This is a substring test, so any reply containing "false" or "error" anywhere
