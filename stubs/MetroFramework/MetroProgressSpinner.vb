@@ -1,7 +1,5 @@
 ' Stand-in for MetroFramework's MetroProgressSpinner (MetroModernUI is not served by any registry here):
 ' a control that keeps Value within 0..Maximum and paints the progress as an arc.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace MetroFramework.Controls
 
