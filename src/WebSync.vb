@@ -1,6 +1,5 @@
 Imports System.Net
 Imports System.Text
-Imports System.Web
 Imports System.IO
 
 Public Module WebSync
