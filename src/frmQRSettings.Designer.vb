@@ -66,6 +66,7 @@ Partial Class frmQRSettings
         Me.TextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox1.Location = New System.Drawing.Point(133, 62)
         Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.ReadOnly = True
         Me.TextBox1.Size = New System.Drawing.Size(238, 22)
         Me.TextBox1.TabIndex = 3
         Me.TextBox1.Text = "Mağaza (Store) ID:"
@@ -75,6 +76,7 @@ Partial Class frmQRSettings
         Me.TextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox2.Location = New System.Drawing.Point(136, 121)
         Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.ReadOnly = True
         Me.TextBox2.Size = New System.Drawing.Size(235, 22)
         Me.TextBox2.TabIndex = 4
         Me.TextBox2.Text = "API Linki:"
@@ -84,6 +86,7 @@ Partial Class frmQRSettings
         Me.TextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox3.Location = New System.Drawing.Point(136, 193)
         Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.ReadOnly = True
         Me.TextBox3.Size = New System.Drawing.Size(235, 24)
         Me.TextBox3.TabIndex = 5
         Me.TextBox3.Text = "Təhlükəsizlik Açar (Key):"

@@ -68,6 +68,8 @@ Public Class LoginAndQRSettingsTests
         Dim cs As String = UseDatabase()
         Dim settings As New RestaurantPOS10.frmQRSettings()
         settings.Show()
+        ' The user types into the value boxes; the caption boxes beside them stay as they are.
+        Assert.All({settings.TextBox1, settings.TextBox2, settings.TextBox3}, Sub(t) Assert.True(t.ReadOnly))
         settings.txtStoreID.Text = "store-9"
         settings.txtApiUrl.Text = "http://127.0.0.1:2/sync.php"
         settings.txtApiKey.Text = "key-9"
